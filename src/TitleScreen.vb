@@ -2,7 +2,8 @@ Public Class TitleScreen
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Hidden rather than closed: this is the main form, and closing it ends the program.
-        Instructions.Hide()
+        Me.Hide()
+        Instructions.Show()
 
     End Sub
 End Class
